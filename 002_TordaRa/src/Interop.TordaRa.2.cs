@@ -367,3 +367,127 @@ namespace TordaRa
 		}
 	}
 }
+namespace TordaRa
+{
+	/// <summary>
+	/// The outgoing event interface of the control; its IID is the one Init looks up.
+	/// </summary>
+	[Guid("e69ae3fa-591f-42f8-b108-36ad8fdee914")]
+	[InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+	public interface IVFVideoEditXEvents
+	{
+		[DispId(1)]
+		void OnError([MarshalAs(UnmanagedType.BStr)] string errorText);
+		[DispId(2)]
+		void OnMotion(int level, [MarshalAs(UnmanagedType.BStr)] string matrix);
+		[DispId(3)]
+		void OnVideoFrameH(uint frame, int startTime, int stopTime);
+		[DispId(4)]
+		void OnVideoFrameI(int frame, int startTime, int stopTime);
+		[DispId(5)]
+		void OnProgress(int progress);
+		[DispId(6)]
+		void OnStart();
+		[DispId(7)]
+		void OnStop();
+	}
+
+	public delegate void IVFVideoEditXEvents_OnErrorEventHandler(string errorText);
+	public delegate void IVFVideoEditXEvents_OnMotionEventHandler(int level, string matrix);
+	public delegate void IVFVideoEditXEvents_OnVideoFrameHEventHandler(uint frame, int startTime, int stopTime);
+	public delegate void IVFVideoEditXEvents_OnVideoFrameIEventHandler(int frame, int startTime, int stopTime);
+	public delegate void IVFVideoEditXEvents_OnProgressEventHandler(int progress);
+	public delegate void IVFVideoEditXEvents_OnStartEventHandler();
+	public delegate void IVFVideoEditXEvents_OnStopEventHandler();
+
+	[ComEventInterface(typeof(IVFVideoEditXEvents), typeof(IVFVideoEditXEvents_EventProvider))]
+	public interface IVFVideoEditXEvents_Event
+	{
+		event IVFVideoEditXEvents_OnErrorEventHandler OnError;
+		event IVFVideoEditXEvents_OnMotionEventHandler OnMotion;
+		event IVFVideoEditXEvents_OnVideoFrameHEventHandler OnVideoFrameH;
+		event IVFVideoEditXEvents_OnVideoFrameIEventHandler OnVideoFrameI;
+		event IVFVideoEditXEvents_OnProgressEventHandler OnProgress;
+		event IVFVideoEditXEvents_OnStartEventHandler OnStart;
+		event IVFVideoEditXEvents_OnStopEventHandler OnStop;
+	}
+
+	/// <summary>
+	/// One helper is advised per added handler; it calls the one delegate the provider set on it.
+	/// </summary>
+	[ClassInterface(ClassInterfaceType.None)]
+	internal sealed class IVFVideoEditXEvents_SinkHelper : IVFVideoEditXEvents
+	{
+		public int m_dwCookie;
+		public IVFVideoEditXEvents_OnErrorEventHandler m_OnErrorDelegate;
+		public IVFVideoEditXEvents_OnMotionEventHandler m_OnMotionDelegate;
+		public IVFVideoEditXEvents_OnVideoFrameHEventHandler m_OnVideoFrameHDelegate;
+		public IVFVideoEditXEvents_OnVideoFrameIEventHandler m_OnVideoFrameIDelegate;
+		public IVFVideoEditXEvents_OnProgressEventHandler m_OnProgressDelegate;
+		public IVFVideoEditXEvents_OnStartEventHandler m_OnStartDelegate;
+		public IVFVideoEditXEvents_OnStopEventHandler m_OnStopDelegate;
+
+		public void OnError(string errorText)
+		{
+			if (m_OnErrorDelegate != null) m_OnErrorDelegate(errorText);
+		}
+		public void OnMotion(int level, string matrix)
+		{
+			if (m_OnMotionDelegate != null) m_OnMotionDelegate(level, matrix);
+		}
+		public void OnVideoFrameH(uint frame, int startTime, int stopTime)
+		{
+			if (m_OnVideoFrameHDelegate != null) m_OnVideoFrameHDelegate(frame, startTime, stopTime);
+		}
+		public void OnVideoFrameI(int frame, int startTime, int stopTime)
+		{
+			if (m_OnVideoFrameIDelegate != null) m_OnVideoFrameIDelegate(frame, startTime, stopTime);
+		}
+		public void OnProgress(int progress)
+		{
+			if (m_OnProgressDelegate != null) m_OnProgressDelegate(progress);
+		}
+		public void OnStart()
+		{
+			if (m_OnStartDelegate != null) m_OnStartDelegate();
+		}
+		public void OnStop()
+		{
+			if (m_OnStopDelegate != null) m_OnStopDelegate();
+		}
+	}
+
+	internal sealed partial class IVFVideoEditXEvents_EventProvider
+	{
+		private IConnectionPointContainer m_ConnectionPointContainer;
+		private IConnectionPoint m_ConnectionPoint;
+		private ArrayList m_aEventSinkHelpers;
+
+#pragma warning disable 465
+		/// <summary>
+		/// Unadvises every helper and releases the point; failures are swallowed.
+		/// </summary>
+		public void Finalize()
+#pragma warning restore 465
+		{
+			lock (this)
+			{
+				if (m_ConnectionPoint == null)
+				{
+					return;
+				}
+				try
+				{
+					foreach (IVFVideoEditXEvents_SinkHelper sinkHelper in m_aEventSinkHelpers)
+					{
+						m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+					}
+					Marshal.ReleaseComObject(m_ConnectionPoint);
+				}
+				catch (Exception)
+				{
+				}
+			}
+		}
+	}
+}

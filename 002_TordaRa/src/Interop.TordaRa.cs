@@ -525,5 +525,512 @@ namespace TordaRa {
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(523)]
         void SetSubComponent([System.Runtime.InteropServices.InAttribute()] bool IsSubComponent);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(-514)]
+        bool Enabled { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(383)]
+        TordaRa.TxVFChromaColor ChromaKey_Color { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(384)]
+        System.Int32 ChromaKey_ContrastHigh { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(385)]
+        System.Int32 ChromaKey_ContrastLow { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(386)]
+        bool ChromaKey_Enabled { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(387)]
+        string ChromaKey_ImageFilename { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(388)]
+        string Control_Version { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(389)]
+        string Custom_Output_Audio_Codec { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(390)]
+        bool Custom_Output_Audio_Codec_Use_Filters_Category { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(391)]
+        bool Custom_Output_Mux_Filter_Is_Encoder { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(392)]
+        string Custom_Output_Mux_Filter_Name { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(393)]
+        string Custom_Output_Special_FileWriter_Filter_Name { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(394)]
+        bool Custom_Output_Special_FileWriter_Needed { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(395)]
+        string Custom_Output_Video_Codec { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(396)]
+        bool Custom_Output_Video_Codec_Use_Filters_Category { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(397)]
+        string Debug_Dir { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(398)]
+        bool Debug_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(399)]
+        System.Int32 DV_Audio_Channels { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(400)]
+        System.Int32 DV_Audio_SampleRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(401)]
+        bool DV_Type2 { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(402)]
+        TordaRa.TxVFDVVideoFormat DV_Video_Format { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(403)]
+        string Encryption_Password { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(404)]
+        System.Int32 FFMPEG_AspectRatioH { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(405)]
+        System.Int32 FFMPEG_AspectRatioW { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(406)]
+        System.Int32 FFMPEG_AudioBitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(407)]
+        System.Int32 FFMPEG_AudioChannels { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(408)]
+        System.Int32 FFMPEG_AudioSampleRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(409)]
+        bool FFMPEG_Interlace { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(410)]
+        TordaRa.TxVFFFMPEGOutputFormat FFMPEG_OutputFormat { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(411)]
+        TordaRa.TxVFFFMPEGTVSystem FFMPEG_TVSystem { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(412)]
+        System.Int32 FFMPEG_VideoBitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(413)]
+        System.Int32 FFMPEG_VideoBufferSize { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(414)]
+        System.Int32 FFMPEG_VideoHeight { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(415)]
+        System.Int32 FFMPEG_VideoMaxBitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(416)]
+        System.Int32 FFMPEG_VideoMinBitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(417)]
+        System.Int32 FFMPEG_VideoWidth { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(418)]
+        TordaRa.TxVFMode Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(419)]
+        bool MotionDetection_Compare_Blue { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(420)]
+        bool MotionDetection_Compare_Green { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(421)]
+        bool MotionDetection_Compare_Greyscale { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(422)]
+        bool MotionDetection_Compare_Red { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(423)]
+        bool MotionDetection_DropFrames_Enabled { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(424)]
+        int MotionDetection_DropFrames_Threshold { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(425)]
+        bool MotionDetection_Enabled { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(426)]
+        int MotionDetection_FrameInterval { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(427)]
+        int MotionDetection_Highlight_Color { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(428)]
+        bool MotionDetection_Highlight_Enabled { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(429)]
+        int MotionDetection_Highlight_Threshold { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(430)]
+        int MotionDetection_Matrix_Height { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(431)]
+        int MotionDetection_Matrix_Width { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(432)]
+        int MP4_Audio_AAC_Bitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(433)]
+        TordaRa.TxVFAACObject MP4_Audio_AAC_Object { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(434)]
+        TordaRa.TxVFAACOutput MP4_Audio_AAC_Output { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(435)]
+        TordaRa.TxVFAACVersion MP4_Audio_AAC_Version { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(436)]
+        int MP4_Video_Bitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(437)]
+        bool MP4_Video_BitrateAuto { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(438)]
+        bool MP4_Video_GOP { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(439)]
+        int MP4_Video_IDR_Period { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(440)]
+        TordaRa.TxVFH264Level MP4_Video_Level { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(441)]
+        TordaRa.TxVFH264MBEncoding MP4_Video_MBEncoding { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(442)]
+        TordaRa.TxVFH264PictureType MP4_Video_PictureType { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(443)]
+        TordaRa.TxVFH264Profile MP4_Video_Profile { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(444)]
+        int MP4_Video_P_Period { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(445)]
+        TordaRa.TxVFH264RateControl MP4_Video_RateControl { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(446)]
+        TordaRa.TxVFH264TimeType MP4_Video_Sequential_Timing { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(447)]
+        TordaRa.TxVFH264TargetUsage MP4_Video_Target_Usage { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(448)]
+        string Output_Filename { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(449)]
+        TordaRa.TxVFOutputFormat Output_Format { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(450)]
+        bool Screen_Aspect_Ratio_Override { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(451)]
+        int Screen_Aspect_Ratio_X { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(452)]
+        int Screen_Aspect_Ratio_Y { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(453)]
+        bool Screen_Flip_Horizontal { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(454)]
+        bool Screen_Flip_Vertical { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(491)]
+        string WMV_Custom_Profile_Language { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(492)]
+        string WMV_Custom_Profile_Name { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(493)]
+        int WMV_Custom_Video_Bitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(494)]
+        int WMV_Custom_Video_Buffer_Size { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(495)]
+        bool WMV_Custom_Video_Buffer_UseDefault { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(496)]
+        string WMV_Custom_Video_Codec { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(497)]
+        double WMV_Custom_Video_FrameRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(498)]
+        int WMV_Custom_Video_Height { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(499)]
+        byte WMV_Custom_Video_KeyFrameInterval { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(500)]
+        TordaRa.TxVFWMVStreamMode WMV_Custom_Video_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(501)]
+        int WMV_Custom_Video_PeakBitRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(502)]
+        byte WMV_Custom_Video_PeakBufferSizeSeconds { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(503)]
+        byte WMV_Custom_Video_Quality { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(504)]
+        bool WMV_Custom_Video_SizeSameAsInput { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(505)]
+        byte WMV_Custom_Video_Smoothness { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(506)]
+        bool WMV_Custom_Video_StreamPresent { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(507)]
+        TordaRa.TxVFTVSystem WMV_Custom_Video_TVSystem { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(508)]
+        int WMV_Custom_Video_Width { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(509)]
+        string WMV_External_Profile_File_Name { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(510)]
+        string WMV_Internal_Profile_Name { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(511)]
+        TordaRa.TxVFWMVMode WMV_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(512)]
+        string WMV_V8_Profile_Name { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(513)]
+        bool ParentBackground { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(514)]
+        bool DoubleBuffered { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(515)]
+        bool AlignDisabled { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(516)]
+        int VisibleDockClientCount { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(522)]
+        bool Visible { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(600)]
+        void Video_Effects_Text_Logo_Plus_Params_Effect([System.Runtime.InteropServices.InAttribute()] int ID, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFTextEffectMode Mode, [System.Runtime.InteropServices.InAttribute()] int InnerColor, [System.Runtime.InteropServices.InAttribute()] int OuterColor, [System.Runtime.InteropServices.InAttribute()] int InnerSize, [System.Runtime.InteropServices.InAttribute()] int OuterSize);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(601)]
+        void Video_Effects_Text_Logo_Plus_Params_Gradient([System.Runtime.InteropServices.InAttribute()] int ID, [System.Runtime.InteropServices.InAttribute()] bool Gradient_Enabled, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFTextGradientMode Mode, [System.Runtime.InteropServices.InAttribute()] int Color1, [System.Runtime.InteropServices.InAttribute()] int Color2);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(602)]
+        void Video_Effects_Text_Logo_Plus_Params_Rotate([System.Runtime.InteropServices.InAttribute()] int ID, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFTextRotationMode RotationMode, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFTextFlipMode FlipMode);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(603)]
+        void Video_Effects_Text_Logo_Plus_Params_Shape([System.Runtime.InteropServices.InAttribute()] int ID, [System.Runtime.InteropServices.InAttribute()] bool Shape_Enabled, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFTextShapeType Type_, [System.Runtime.InteropServices.InAttribute()] int X, [System.Runtime.InteropServices.InAttribute()] int Y, [System.Runtime.InteropServices.InAttribute()] int Width, [System.Runtime.InteropServices.InAttribute()] int Height, [System.Runtime.InteropServices.InAttribute()] int Color);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(604)]
+        void Video_Effects_Text_Logo_Plus_Params_Text([System.Runtime.InteropServices.InAttribute()] int ID, [System.Runtime.InteropServices.InAttribute()] bool BG_Transparent, [System.Runtime.InteropServices.InAttribute()] int BG_Color, [System.Runtime.InteropServices.InAttribute()] bool Vertical, [System.Runtime.InteropServices.InAttribute()] bool RightToLeft, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFTextAlign Align, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFTextAntialiasingMode Antialiasing, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFTextDrawMode DrawMode);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(605)]
+        void Video_Effect_Ex([System.Runtime.InteropServices.InAttribute()] int ID, [System.Runtime.InteropServices.InAttribute()] int StartTime, [System.Runtime.InteropServices.InAttribute()] int StopTime, [System.Runtime.InteropServices.InAttribute()] bool Enabled, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFEffectType Effect, [System.Runtime.InteropServices.InAttribute()] double Amount, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Additional_params);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(606)]
+        void Input_Add_Image_File([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Filename, [System.Runtime.InteropServices.InAttribute()] int Duration, [System.Runtime.InteropServices.InAttribute()] int TimelineInsertTime, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFVideoStretchMode StretchMode);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(607)]
+        void Input_Add_Video_File_Ext([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Filename, [System.Runtime.InteropServices.InAttribute()] int FileBeginTime, [System.Runtime.InteropServices.InAttribute()] int FileEndTime, [System.Runtime.InteropServices.InAttribute()] int TimelineInsertTime, [System.Runtime.InteropServices.InAttribute()] TordaRa.TxVFVideoStretchMode StretchMode, [System.Runtime.InteropServices.InAttribute()] double Rate);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(608)]
+        bool IsFilePlayable([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Filename, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref TordaRa.TxVFFilePlayError ErrorCode, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string ErrorText);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(609)]
+        bool Video_Codec_Has_Dialog([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.InAttribute()] TxVFPropertyPage PageType);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(610)]
+        void Video_Codec_Show_Dialog([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.InAttribute()] TxVFPropertyPage PageType);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(611)]
+        void Audio_Effects_PitchScale([System.Runtime.InteropServices.InAttribute()] int Stream, [System.Runtime.InteropServices.InAttribute()] int ID, [System.Runtime.InteropServices.InAttribute()] TxVFFFTSize FFTSize, [System.Runtime.InteropServices.InAttribute()] int Pitch, [System.Runtime.InteropServices.InAttribute()] int Quality, [System.Runtime.InteropServices.InAttribute()] bool Separate);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(612)]
+        bool DirectShow_Filter_Has_Dialog([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.InAttribute()] TxVFPropertyPage PageType);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(613)]
+        void DirectShow_Filter_Show_Dialog([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.InAttribute()] TxVFPropertyPage PageType);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(614)]
+        bool Audio_Codec_Has_Dialog([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.InAttribute()] TxVFPropertyPage PageType);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(615)]
+        void Audio_Codec_Show_Dialog([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.InAttribute()] TxVFPropertyPage PageType);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(616)]
+        void Audio_Effects_Add([System.Runtime.InteropServices.InAttribute()] int Stream, [System.Runtime.InteropServices.InAttribute()] TxVFAudioEffectType Type_, [System.Runtime.InteropServices.InAttribute()] bool Enabled, [System.Runtime.InteropServices.InAttribute()] int StartTime, [System.Runtime.InteropServices.InAttribute()] int StopTime);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(617)]
+        void Audio_Effects_Equalizer([System.Runtime.InteropServices.InAttribute()] int Stream, [System.Runtime.InteropServices.InAttribute()] int ID, [System.Runtime.InteropServices.InAttribute()] TxVFFFTSize FFTSize, [System.Runtime.InteropServices.InAttribute()] bool Separate);
+        
+        [System.Runtime.InteropServices.DispIdAttribute(700)]
+        int Audio_Codec_BPS { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(701)]
+        int Audio_Codec_Channels { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(702)]
+        int Audio_Codec_SampleRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(703)]
+        string Audio_Codec_Name { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(704)]
+        string Video_Codec_Name { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(705)]
+        bool Audio_Effects_Enabled { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(706)]
+        bool Video_Effects_Enabled { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(707)]
+        bool Audio_Preview_Enabled { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(708)]
+        bool Screen_Stretch { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(709)]
+        int Audio_LAME_CBR_Bitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(710)]
+        int Audio_LAME_Encoding_Quality { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(711)]
+        int Audio_LAME_Sample_Rate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(712)]
+        int Audio_LAME_VBR_Max_Bitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(713)]
+        int Audio_LAME_VBR_Min_Bitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(714)]
+        int Audio_LAME_VBR_Quality { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(715)]
+        bool Audio_LAME_CRC_Protected { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(716)]
+        bool Audio_LAME_Copyright { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(717)]
+        bool Audio_LAME_Disable_Short_Blocks { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(718)]
+        bool Audio_LAME_Enable_Xing_VBR_Tag { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(719)]
+        bool Audio_LAME_Force_Mono { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(720)]
+        bool Audio_LAME_Keep_All_Frequencies { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(721)]
+        bool Audio_LAME_Mode_Fixed { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(722)]
+        bool Audio_LAME_Original { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(723)]
+        bool Audio_LAME_Strict_ISO_Compilance { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(724)]
+        bool Audio_LAME_Strictly_Enforce_VBR_Min_Bitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(725)]
+        bool Audio_LAME_UseInAVI { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(726)]
+        bool Audio_LAME_VBR_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(727)]
+        bool Audio_LAME_Voice_Encoding_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(728)]
+        TordaRa.TxVFLameChannelsMode Audio_LAME_Channels_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(729)]
+        int Audio_OggVorbis_AvgBitRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(730)]
+        int Audio_OggVorbis_MaxBitRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(731)]
+        int Audio_OggVorbis_MinBitRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(732)]
+        double Audio_OggVorbis_Quality { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(733)]
+        TordaRa.TxVFVorbisMode Audio_OggVorbis_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(734)]
+        TordaRa.TxVFVorbisMode WebM_Audio_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(735)]
+        int WebM_Audio_AvgBitRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(736)]
+        int WebM_Audio_MaxBitRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(737)]
+        int WebM_Audio_MinBitRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(738)]
+        int WebM_Audio_Quality { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(739)]
+        double Video_FrameRate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(740)]
+        TordaRa.TxVFVideoRenderer Video_Renderer { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(741)]
+        string Video_Renderer_Deinterlace_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(742)]
+        bool Video_Renderer_Deinterlace_UseDefault { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(743)]
+        bool Video_Resize { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(744)]
+        int Video_Resize_Height { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(745)]
+        int Video_Resize_Width { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(746)]
+        string WMV_Custom_Audio_Codec { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(747)]
+        string WMV_Custom_Audio_Format { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(748)]
+        TordaRa.TxVFWMVStreamMode WMV_Custom_Audio_Mode { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(749)]
+        int WMV_Custom_Audio_PeakBitrate { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(750)]
+        bool WMV_Custom_Audio_StreamPresent { get; set; }
     }
 }
