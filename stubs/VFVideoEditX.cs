@@ -126,7 +126,7 @@ namespace TordaRa
 
         static void ShowDialog(string name, TxVFPropertyPage pageType)
         {
-            new Form { Text = name + " - " + pageType }.Show();
+            new Form { Text = name + (pageType == TxVFPropertyPage.vfpConfig ? " - config page" : " - source page") }.Show();
         }
 
         public bool Video_Codec_Has_Dialog(string Name, TxVFPropertyPage PageType) => HasDialog(VideoCodecs, Name, PageType);
