@@ -149,6 +149,9 @@ namespace TordaRa
                 return;
             }
             progress = 0;
+            // A Start during a job starts it over; the old timer would otherwise tick on unstopped.
+            if (timer != null)
+                timer.Dispose();
             timer = new Timer { Interval = 50 };
             timer.Tick += Step;
             Raise(s => s.OnStart());
