@@ -815,7 +815,8 @@ Partial Class Form1
         Me.btClearList.AutoSize = True
         Me.flowPage1.Controls.Add(Me.btClearList)
         Me.cbAddFullFile.Name = "cbAddFullFile"
-        Me.cbAddFullFile.Text = "Use start and stop"
+        Me.cbAddFullFile.Text = "Add full file"
+        Me.cbAddFullFile.Checked = True
         Me.cbAddFullFile.AutoSize = True
         Me.flowPage1.Controls.Add(Me.cbAddFullFile)
         Me.edStartTime.Name = "edStartTime"
@@ -829,7 +830,8 @@ Partial Class Form1
         Me.edStopTime.Width = 80
         Me.flowPage1.Controls.Add(Me.edStopTime)
         Me.cbInsertAfterPreviousFile.Name = "cbInsertAfterPreviousFile"
-        Me.cbInsertAfterPreviousFile.Text = "Insert at"
+        Me.cbInsertAfterPreviousFile.Text = "Insert after previous file"
+        Me.cbInsertAfterPreviousFile.Checked = True
         Me.cbInsertAfterPreviousFile.AutoSize = True
         Me.flowPage1.Controls.Add(Me.cbInsertAfterPreviousFile)
         Me.edInsertTime.Name = "edInsertTime"

@@ -112,11 +112,11 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' The name must have an extension. With none, GetFileExt returns "" and String.Replace throws
-    ''' ArgumentException on an empty search string.
+    ''' Only the extension at the end of the name is replaced. With none, GetFileExt returns "" and
+    ''' Ext is appended.
     ''' </summary>
     Public Function ChangeFileExt(ByVal FileName As String, ByVal Ext As String) As String
-        Return FileName.Replace(GetFileExt(FileName), Ext)
+        Return FileName.Substring(0, FileName.Length - GetFileExt(FileName).Length) + Ext
     End Function 'ChangeFileExt
 
 
@@ -240,26 +240,25 @@ Partial Public Class Form1
         Dim file As String
 
         file = OpenDialog1.FileName
-        lbFiles.Items.Add(file)
 
         ' The input kind is decided only by extension, compared case-insensitively, so "photo.Jpg"
         ' counts as an image. Any extension not listed here, including none, falls through to the
         ' video branch.
         If (0 = String.Compare(GetFileExt(file), ".BMP", True) Or 0 = String.Compare(GetFileExt(file), ".JPG", True) Or 0 = String.Compare(GetFileExt(file), ".JPEG", True) Or 0 = String.Compare(GetFileExt(file), ".GIF", True) Or 0 = String.Compare(GetFileExt(file), ".PNG", True)) Then
-            ' When cbAddFullFile is unchecked, an image gets a fixed duration of 2000, and audio
-            ' and video get -1 for start and stop. When it is checked, the text boxes supply the
+            ' When cbAddFullFile is checked, an image gets a fixed duration of 2000, and audio
+            ' and video get -1 for start and stop. When it is unchecked, the text boxes supply the
             ' times.
-            If (Not cbAddFullFile.Checked) Then
-                ' When cbInsertAfterPreviousFile is unchecked, -1 is passed as the insert time.
+            If (cbAddFullFile.Checked) Then
+                ' When cbInsertAfterPreviousFile is checked, -1 is passed as the insert time.
                 ' Otherwise edInsertTime is parsed, and non-numeric text there throws
                 ' FormatException.
-                If (Not cbInsertAfterPreviousFile.Checked) Then
+                If (cbInsertAfterPreviousFile.Checked) Then
                     VideoEdit1.Input_Add_Image_File(file, 2000, -1, TxVFVideoStretchMode.vsmStretch)
                 Else
                     VideoEdit1.Input_Add_Image_File(file, 2000, Convert.ToInt32(edInsertTime.Text), TxVFVideoStretchMode.vsmStretch)
                 End If
             Else
-                If (Not cbInsertAfterPreviousFile.Checked) Then
+                If (cbInsertAfterPreviousFile.Checked) Then
                     ' An image has no start or stop of its own, so only their difference is used
                     ' as its duration. For example start 1000 and stop 5000 give 4000.
                     VideoEdit1.Input_Add_Image_File(file, Convert.ToInt32(edStopTime.Text) - Convert.ToInt32(edStartTime.Text), -1, TxVFVideoStretchMode.vsmStretch)
@@ -268,8 +267,8 @@ Partial Public Class Form1
                 End If
             End If
         ElseIf (0 = String.Compare(GetFileExt(file), ".WAV", True) Or 0 = String.Compare(GetFileExt(file), ".MP3", True) Or 0 = String.Compare(GetFileExt(file), ".OGG", True) Or 0 = String.Compare(GetFileExt(file), ".WMA", True)) Then
-            If (Not cbAddFullFile.Checked) Then
-                If (Not cbInsertAfterPreviousFile.Checked) Then
+            If (cbAddFullFile.Checked) Then
+                If (cbInsertAfterPreviousFile.Checked) Then
                     ' VB's "/" yields a Double, so the trackbar value is a percentage turned into
                     ' a rate factor: 150 gives 1.5 and 50 gives 0.5, with no integer truncation.
                     VideoEdit1.Input_Add_Audio_File_Ext(file, -1, -1, -1, "", 0, 0, (tbSpeed.Value / 100))
@@ -277,15 +276,15 @@ Partial Public Class Form1
                     VideoEdit1.Input_Add_Audio_File_Ext(file, -1, -1, Convert.ToInt32(edInsertTime.Text), "", 0, 0, (tbSpeed.Value / 100))
                 End If
             Else
-                If (Not cbInsertAfterPreviousFile.Checked) Then
+                If (cbInsertAfterPreviousFile.Checked) Then
                     VideoEdit1.Input_Add_Audio_File_Ext(file, Convert.ToInt32(edStartTime.Text), Convert.ToInt32(edStopTime.Text), -1, "", 0, 0, (tbSpeed.Value / 100))
                 Else
                     VideoEdit1.Input_Add_Audio_File_Ext(file, Convert.ToInt32(edStartTime.Text), Convert.ToInt32(edStopTime.Text), Convert.ToInt32(edInsertTime.Text), "", 0, 0, (tbSpeed.Value / 100))
                 End If
             End If
         Else
-            If (Not cbAddFullFile.Checked) Then
-                If (Not cbInsertAfterPreviousFile.Checked) Then
+            If (cbAddFullFile.Checked) Then
+                If (cbInsertAfterPreviousFile.Checked) Then
                     ' A video file is added twice, once as video and once as audio, with the same
                     ' start, stop, insert time and speed so that both streams line up. The audio
                     ' call passes the file name where audio-only inputs pass "".
@@ -296,7 +295,7 @@ Partial Public Class Form1
                     VideoEdit1.Input_Add_Audio_File_Ext(file, -1, -1, Convert.ToInt32(edInsertTime.Text), file, 0, 0, (tbSpeed.Value / 100))
                 End If
             Else
-                If (Not cbInsertAfterPreviousFile.Checked) Then
+                If (cbInsertAfterPreviousFile.Checked) Then
                     VideoEdit1.Input_Add_Video_File_Ext(file, Convert.ToInt32(edStartTime.Text), Convert.ToInt32(edStopTime.Text), -1, TxVFVideoStretchMode.vsmStretch, (tbSpeed.Value / 100))
                     VideoEdit1.Input_Add_Audio_File_Ext(file, Convert.ToInt32(edStartTime.Text), Convert.ToInt32(edStopTime.Text), -1, file, 0, 0, (tbSpeed.Value / 100))
                 Else
@@ -305,6 +304,8 @@ Partial Public Class Form1
                 End If
             End If
         End If
+
+        lbFiles.Items.Add(file)
     End Sub
 
     Private Sub btSelectOutput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSelectOutput.Click

@@ -103,13 +103,13 @@ Public Class Form1Tests
     <Fact>
     Public Sub AddedFilesReachTheEngineWithTheirOptionsAndStopClearsTheLists()
         Dim image As String = NewFile("a.jpg"), sound As String = NewFile("b.wav"), video As String = NewFile("c.avi")
-        [Get](Of CheckBox)("cbAddFullFile").Checked = True
+        [Get](Of CheckBox)("cbAddFullFile").Checked = False
         [Get](Of TextBox)("edStartTime").Text = "1000"
         AddFile(image)
         ' Mono's file dialog deadlocks closing on a folder that holds a picture, so the picture goes once added.
         IO.File.Delete(image)
-        [Get](Of CheckBox)("cbAddFullFile").Checked = False
-        [Get](Of CheckBox)("cbInsertAfterPreviousFile").Checked = True
+        [Get](Of CheckBox)("cbAddFullFile").Checked = True
+        [Get](Of CheckBox)("cbInsertAfterPreviousFile").Checked = False
         [Get](Of TextBox)("edInsertTime").Text = "500"
         [Get](Of TrackBar)("tbSpeed").Value = 150
         AddFile(sound)
