@@ -15,13 +15,13 @@ namespace AxTordaRa
         private TordaRa.IVFVideoEditX ocx;
         private AxVFVideoEditXEventMulticaster eventMulticaster;
         private AxHost.ConnectionPointCookie cookie;
-        private IVFVideoEditXEvents_OnErrorEventHandler a;
-        private IVFVideoEditXEvents_OnMotionEventHandler b;
-        private IVFVideoEditXEvents_OnVideoFrameHEventHandler c;
-        private IVFVideoEditXEvents_OnVideoFrameIEventHandler d;
-        private IVFVideoEditXEvents_OnProgressEventHandler f;
-        private EventHandler g;
-        private EventHandler h;
+        private IVFVideoEditXEvents_OnErrorEventHandler onError;
+        private IVFVideoEditXEvents_OnMotionEventHandler onMotion;
+        private IVFVideoEditXEvents_OnVideoFrameHEventHandler onVideoFrameH;
+        private IVFVideoEditXEvents_OnVideoFrameIEventHandler onVideoFrameI;
+        private IVFVideoEditXEvents_OnProgressEventHandler onProgress;
+        private EventHandler onStart;
+        private EventHandler onStop;
 
         public AxVFVideoEditX() :
                 base("40c4275c-aa7f-4b42-a85e-56bb31fcaa14")

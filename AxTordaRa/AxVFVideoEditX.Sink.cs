@@ -66,57 +66,57 @@ namespace AxTordaRa
         /// </summary>
         internal void RaiseOnOnError(object sender, IVFVideoEditXEvents_OnErrorEvent e)
         {
-            if (this.a != null)
+            if (this.onError != null)
             {
-                this.a(sender, e);
+                this.onError(sender, e);
             }
         }
 
         internal void RaiseOnOnMotion(object sender, IVFVideoEditXEvents_OnMotionEvent e)
         {
-            if (this.b != null)
+            if (this.onMotion != null)
             {
-                this.b(sender, e);
+                this.onMotion(sender, e);
             }
         }
 
         internal void RaiseOnOnVideoFrameH(object sender, IVFVideoEditXEvents_OnVideoFrameHEvent e)
         {
-            if (this.c != null)
+            if (this.onVideoFrameH != null)
             {
-                this.c(sender, e);
+                this.onVideoFrameH(sender, e);
             }
         }
 
         internal void RaiseOnOnVideoFrameI(object sender, IVFVideoEditXEvents_OnVideoFrameIEvent e)
         {
-            if (this.d != null)
+            if (this.onVideoFrameI != null)
             {
-                this.d(sender, e);
+                this.onVideoFrameI(sender, e);
             }
         }
 
         internal void RaiseOnOnProgress(object sender, IVFVideoEditXEvents_OnProgressEvent e)
         {
-            if (this.f != null)
+            if (this.onProgress != null)
             {
-                this.f(sender, e);
+                this.onProgress(sender, e);
             }
         }
 
         internal void RaiseOnOnStart(object sender, EventArgs e)
         {
-            if (this.g != null)
+            if (this.onStart != null)
             {
-                this.g(sender, e);
+                this.onStart(sender, e);
             }
         }
 
         internal void RaiseOnOnStop(object sender, EventArgs e)
         {
-            if (this.h != null)
+            if (this.onStop != null)
             {
-                this.h(sender, e);
+                this.onStop(sender, e);
             }
         }
     }

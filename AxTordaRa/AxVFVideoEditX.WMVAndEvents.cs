@@ -759,7 +759,7 @@ namespace AxTordaRa
             {
                 // Combine returns value itself when the current list is null, so the first
                 // subscriber needs no special case. A null value leaves the list unchanged.
-                this.a = (IVFVideoEditXEvents_OnErrorEventHandler)System.Delegate.Combine(this.a, value);
+                this.onError = (IVFVideoEditXEvents_OnErrorEventHandler)System.Delegate.Combine(this.onError, value);
 
                 return;
             }
@@ -769,7 +769,7 @@ namespace AxTordaRa
                 // Remove takes out only the last matching occurrence. A handler added twice must
                 // be removed twice. Removing the final handler leaves null, and removing one that
                 // was never added changes nothing.
-                this.a = (IVFVideoEditXEvents_OnErrorEventHandler)System.Delegate.Remove(this.a, value);
+                this.onError = (IVFVideoEditXEvents_OnErrorEventHandler)System.Delegate.Remove(this.onError, value);
 
                 return;
             }
@@ -780,14 +780,14 @@ namespace AxTordaRa
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.b = (IVFVideoEditXEvents_OnMotionEventHandler)System.Delegate.Combine(this.b, value);
+                this.onMotion = (IVFVideoEditXEvents_OnMotionEventHandler)System.Delegate.Combine(this.onMotion, value);
 
                 return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.b = (IVFVideoEditXEvents_OnMotionEventHandler)System.Delegate.Remove(this.b, value);
+                this.onMotion = (IVFVideoEditXEvents_OnMotionEventHandler)System.Delegate.Remove(this.onMotion, value);
 
                 return;
             }
@@ -798,14 +798,14 @@ namespace AxTordaRa
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.c = (IVFVideoEditXEvents_OnVideoFrameHEventHandler)System.Delegate.Combine(this.c, value);
+                this.onVideoFrameH = (IVFVideoEditXEvents_OnVideoFrameHEventHandler)System.Delegate.Combine(this.onVideoFrameH, value);
 
                 return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.c = (IVFVideoEditXEvents_OnVideoFrameHEventHandler)System.Delegate.Remove(this.c, value);
+                this.onVideoFrameH = (IVFVideoEditXEvents_OnVideoFrameHEventHandler)System.Delegate.Remove(this.onVideoFrameH, value);
 
                 return;
             }
@@ -816,14 +816,14 @@ namespace AxTordaRa
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.d = (IVFVideoEditXEvents_OnVideoFrameIEventHandler)System.Delegate.Combine(this.d, value);
+                this.onVideoFrameI = (IVFVideoEditXEvents_OnVideoFrameIEventHandler)System.Delegate.Combine(this.onVideoFrameI, value);
 
                 return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.d = (IVFVideoEditXEvents_OnVideoFrameIEventHandler)System.Delegate.Remove(this.d, value);
+                this.onVideoFrameI = (IVFVideoEditXEvents_OnVideoFrameIEventHandler)System.Delegate.Remove(this.onVideoFrameI, value);
 
                 return;
             }
@@ -834,14 +834,14 @@ namespace AxTordaRa
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.f = (IVFVideoEditXEvents_OnProgressEventHandler)System.Delegate.Combine(this.f, value);
+                this.onProgress = (IVFVideoEditXEvents_OnProgressEventHandler)System.Delegate.Combine(this.onProgress, value);
 
                 return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.f = (IVFVideoEditXEvents_OnProgressEventHandler)System.Delegate.Remove(this.f, value);
+                this.onProgress = (IVFVideoEditXEvents_OnProgressEventHandler)System.Delegate.Remove(this.onProgress, value);
 
                 return;
             }
@@ -856,14 +856,14 @@ namespace AxTordaRa
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.g = (EventHandler)System.Delegate.Combine(this.g, value);
+                this.onStart = (EventHandler)System.Delegate.Combine(this.onStart, value);
 
                 return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.g = (EventHandler)System.Delegate.Remove(this.g, value);
+                this.onStart = (EventHandler)System.Delegate.Remove(this.onStart, value);
 
                 return;
             }
@@ -874,14 +874,14 @@ namespace AxTordaRa
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.h = (EventHandler)System.Delegate.Combine(this.h, value);
+                this.onStop = (EventHandler)System.Delegate.Combine(this.onStop, value);
 
                 return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.h = (EventHandler)System.Delegate.Remove(this.h, value);
+                this.onStop = (EventHandler)System.Delegate.Remove(this.onStop, value);
 
                 return;
             }
