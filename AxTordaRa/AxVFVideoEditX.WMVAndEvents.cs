@@ -21,11 +21,10 @@ namespace AxTordaRa
         {
             get
             {
-                // The cast to object forces a plain reference comparison, so no overloaded
-                // equality operator can take part. The field is null until the underlying control
-                // has been created and attached, and again after it is released. In that window
-                // every accessor that follows this pattern throws rather than returning a default.
-                if ((object)this.ocx == null)
+                // The field is null until the underlying control has been created and attached,
+                // and again after it is released. In that window every accessor that follows this
+                // pattern throws rather than returning a default.
+                if (this.ocx == null)
                 {
                     // The exception carries the member name and the access kind, so a caller can
                     // tell a failed get from a failed set on the same property.
@@ -36,7 +35,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Profile_Language", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -53,7 +52,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Profile_Name", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -62,7 +61,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Profile_Name", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -80,7 +79,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Bitrate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -89,7 +88,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Bitrate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -104,7 +103,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Buffer_Size", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -113,7 +112,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Buffer_Size", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -132,7 +131,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Buffer_UseDefault", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -141,7 +140,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Buffer_UseDefault", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -156,7 +155,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Codec", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -165,7 +164,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Codec", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -183,7 +182,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_FrameRate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -192,7 +191,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_FrameRate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -207,7 +206,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Height", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -216,7 +215,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Height", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -235,7 +234,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_KeyFrameInterval", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -244,7 +243,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_KeyFrameInterval", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -263,7 +262,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Mode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -272,7 +271,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Mode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -287,7 +286,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_PeakBitRate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -296,7 +295,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_PeakBitRate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -315,7 +314,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_PeakBufferSizeSeconds", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -324,7 +323,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_PeakBufferSizeSeconds", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -339,7 +338,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Quality", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -348,7 +347,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Quality", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -367,7 +366,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_SizeSameAsInput", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -376,7 +375,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_SizeSameAsInput", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -391,7 +390,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Smoothness", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -400,7 +399,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Smoothness", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -415,7 +414,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_StreamPresent", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -424,7 +423,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_StreamPresent", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -439,7 +438,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_TVSystem", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -448,7 +447,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_TVSystem", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -463,7 +462,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Width", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -472,7 +471,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Custom_Video_Width", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -491,7 +490,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_External_Profile_File_Name", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -500,7 +499,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_External_Profile_File_Name", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -515,7 +514,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Internal_Profile_Name", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -524,7 +523,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Internal_Profile_Name", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -539,7 +538,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Mode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -548,7 +547,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_Mode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -563,7 +562,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_V8_Profile_Name", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -572,7 +571,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("WMV_V8_Profile_Name", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -592,7 +591,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("ParentBackground", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -601,7 +600,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("ParentBackground", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -622,7 +621,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("DoubleBuffered", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -631,7 +630,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("DoubleBuffered", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -651,7 +650,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("AlignDisabled", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -671,7 +670,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("VisibleDockClientCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -695,7 +694,7 @@ namespace AxTordaRa
                 // Both conditions must hold before the control is asked. Until then, the managed
                 // value answers, so reading Enabled during construction or after disposal does not
                 // throw.
-                if ((object)this.ocx != null && this.PropsValid())
+                if (this.ocx != null && this.PropsValid())
                 {
                     return this.ocx.Enabled;
                 }
@@ -708,12 +707,10 @@ namespace AxTordaRa
                 // control exists yet. The control is told only when it is present.
                 base.Enabled = value;
 
-                if ((object)this.ocx != null) 
+                if (this.ocx != null)
                 {
                     this.ocx.Enabled = value;
                 }
-
-                return;
             }
         }
 
@@ -729,7 +726,7 @@ namespace AxTordaRa
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlVisible", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -738,7 +735,7 @@ namespace AxTordaRa
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new AxHost.InvalidActiveXStateException("CtlVisible", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -760,8 +757,6 @@ namespace AxTordaRa
                 // Combine returns value itself when the current list is null, so the first
                 // subscriber needs no special case. A null value leaves the list unchanged.
                 this.onError = (IVFVideoEditXEvents_OnErrorEventHandler)System.Delegate.Combine(this.onError, value);
-
-                return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
@@ -770,8 +765,6 @@ namespace AxTordaRa
                 // be removed twice. Removing the final handler leaves null, and removing one that
                 // was never added changes nothing.
                 this.onError = (IVFVideoEditXEvents_OnErrorEventHandler)System.Delegate.Remove(this.onError, value);
-
-                return;
             }
         }
 
@@ -781,15 +774,11 @@ namespace AxTordaRa
             add
             {
                 this.onMotion = (IVFVideoEditXEvents_OnMotionEventHandler)System.Delegate.Combine(this.onMotion, value);
-
-                return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
                 this.onMotion = (IVFVideoEditXEvents_OnMotionEventHandler)System.Delegate.Remove(this.onMotion, value);
-
-                return;
             }
         }
 
@@ -799,15 +788,11 @@ namespace AxTordaRa
             add
             {
                 this.onVideoFrameH = (IVFVideoEditXEvents_OnVideoFrameHEventHandler)System.Delegate.Combine(this.onVideoFrameH, value);
-
-                return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
                 this.onVideoFrameH = (IVFVideoEditXEvents_OnVideoFrameHEventHandler)System.Delegate.Remove(this.onVideoFrameH, value);
-
-                return;
             }
         }
 
@@ -817,15 +802,11 @@ namespace AxTordaRa
             add
             {
                 this.onVideoFrameI = (IVFVideoEditXEvents_OnVideoFrameIEventHandler)System.Delegate.Combine(this.onVideoFrameI, value);
-
-                return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
                 this.onVideoFrameI = (IVFVideoEditXEvents_OnVideoFrameIEventHandler)System.Delegate.Remove(this.onVideoFrameI, value);
-
-                return;
             }
         }
 
@@ -835,15 +816,11 @@ namespace AxTordaRa
             add
             {
                 this.onProgress = (IVFVideoEditXEvents_OnProgressEventHandler)System.Delegate.Combine(this.onProgress, value);
-
-                return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
                 this.onProgress = (IVFVideoEditXEvents_OnProgressEventHandler)System.Delegate.Remove(this.onProgress, value);
-
-                return;
             }
         }
 
@@ -857,15 +834,11 @@ namespace AxTordaRa
             add
             {
                 this.onStart = (EventHandler)System.Delegate.Combine(this.onStart, value);
-
-                return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
                 this.onStart = (EventHandler)System.Delegate.Remove(this.onStart, value);
-
-                return;
             }
         }
 
@@ -875,15 +848,11 @@ namespace AxTordaRa
             add
             {
                 this.onStop = (EventHandler)System.Delegate.Combine(this.onStop, value);
-
-                return;
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
                 this.onStop = (EventHandler)System.Delegate.Remove(this.onStop, value);
-
-                return;
             }
         }
 
@@ -894,62 +863,52 @@ namespace AxTordaRa
         /// </summary>
         public virtual int DrawTextBiDiModeFlagsReadingOnly()
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("DrawTextBiDiModeFlagsReadingOnly", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            var v = this.ocx.DrawTextBiDiModeFlagsReadingOnly();
-
-            return v;
+            return this.ocx.DrawTextBiDiModeFlagsReadingOnly();
         }
 
         public virtual void InitiateAction()
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("InitiateAction", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             this.ocx.InitiateAction();
-
-            return;
         }
 
         public virtual bool IsRightToLeft()
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("IsRightToLeft", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            var v = this.ocx.IsRightToLeft();
-
-            return v;
+            return this.ocx.IsRightToLeft();
         }
 
         public virtual bool UseRightToLeftReading()
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("UseRightToLeftReading", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            var v = this.ocx.UseRightToLeftReading();
-
-            return v;
+            return this.ocx.UseRightToLeftReading();
         }
 
         public virtual bool UseRightToLeftScrollBar()
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("UseRightToLeftScrollBar", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            var v = this.ocx.UseRightToLeftScrollBar();
-
-            return v;
+            return this.ocx.UseRightToLeftScrollBar();
         }
 
         /// <summary>
@@ -958,14 +917,12 @@ namespace AxTordaRa
         /// </summary>
         public virtual void SetSubComponent(bool isSubComponent)
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("SetSubComponent", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             this.ocx.SetSubComponent(isSubComponent);
-
-            return;
         }
 
         /// <summary>
@@ -974,14 +931,12 @@ namespace AxTordaRa
         /// </summary>
         public virtual void Video_Transition_Add(int startTime, int stopTime, int iD)
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Transition_Add", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             this.ocx.Video_Transition_Add(startTime, stopTime, iD);
-
-            return;
         }
 
         /// <summary>
@@ -990,14 +945,12 @@ namespace AxTordaRa
         /// </summary>
         public virtual void Video_Transition_Add_Ext(int startTime, int stopTime, int iD, int borderColor, int borderSoftness, int borderWidth, int offsetX, int offsetY, int replicateX, int replicateY, int scaleX, int scaleY)
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Transition_Add_Ext", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             this.ocx.Video_Transition_Add_Ext(startTime, stopTime, iD, borderColor, borderSoftness, borderWidth, offsetX, offsetY, replicateX, replicateY, scaleX, scaleY);
-
-            return;
         }
 
         /// <summary>
@@ -1007,14 +960,12 @@ namespace AxTordaRa
         /// </summary>
         public virtual void Video_Transition_Add_FadeIn(int startTime, int stopTime, uint color, int startPerc, int stopPerc)
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Transition_Add_FadeIn", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             this.ocx.Video_Transition_Add_FadeIn(startTime, stopTime, color, startPerc, stopPerc);
-
-            return;
         }
 
         /// <summary>
@@ -1023,14 +974,12 @@ namespace AxTordaRa
         /// </summary>
         public virtual void Video_Transition_Add_FadeOut(int startTime, int stopTime, uint color, int startPerc, int stopPerc)
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Transition_Add_FadeOut", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             this.ocx.Video_Transition_Add_FadeOut(startTime, stopTime, color, startPerc, stopPerc);
-
-            return;
         }
 
         /// <summary>
@@ -1040,14 +989,12 @@ namespace AxTordaRa
         /// </summary>
         public virtual void Video_Transition_Add_PIP_Ext(int startTime, int stopTime, int left, int top, int width, int height, int srcLeft, int srcTop, int srcWidth, int srcHeight)
         {
-            if ((object)this.ocx == null)
+            if (this.ocx == null)
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Transition_Add_PIP_Ext", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             this.ocx.Video_Transition_Add_PIP_Ext(startTime, stopTime, left, top, width, height, srcLeft, srcTop, srcWidth, srcHeight);
-
-            return;
         }
     }
 }

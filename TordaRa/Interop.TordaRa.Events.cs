@@ -17,7 +17,7 @@ namespace TordaRa
 			// A failing lookup surfaces as an exception, so m_ConnectionPoint stays null and the
 			// next add runs Init again.
 			m_ConnectionPointContainer.FindConnectionPoint(ref guid,out tmp);
-			m_ConnectionPoint = (IConnectionPoint) tmp;
+			m_ConnectionPoint = tmp;
 			// Init runs only when m_ConnectionPoint is null, which happens before the first add or
 			// after the last removal, so replacing the list never drops a live helper.
 			m_aEventSinkHelpers = new ArrayList();

@@ -202,17 +202,17 @@ Partial Public Class Form1
 
             ' The fields are in kbit/s and the component takes bit/s, so 2000 becomes 2,000,000.
             ' The multiply is Integer arithmetic, so any entry above 2,147,483 overflows and
-            ' throws before CInt runs.
-            VideoEdit1.FFMPEG_VideoBitrate = CInt(Convert.ToInt32(edFFTargetBitrate.Text) * 1000)
-            VideoEdit1.FFMPEG_VideoMaxBitrate = CInt(Convert.ToInt32(edFFVideoBitrateMax.Text) * 1000)
-            VideoEdit1.FFMPEG_VideoMinBitrate = CInt(Convert.ToInt32(edFFVideoBitrateMin.Text) * 1000)
+            ' throws.
+            VideoEdit1.FFMPEG_VideoBitrate = Convert.ToInt32(edFFTargetBitrate.Text) * 1000
+            VideoEdit1.FFMPEG_VideoMaxBitrate = Convert.ToInt32(edFFVideoBitrateMax.Text) * 1000
+            VideoEdit1.FFMPEG_VideoMinBitrate = Convert.ToInt32(edFFVideoBitrateMin.Text) * 1000
             ' Unlike the bitrates above and below, the buffer size is passed without scaling.
             VideoEdit1.FFMPEG_VideoBufferSize = Convert.ToInt32(edFFVBVBufferSize.Text)
 
             VideoEdit1.FFMPEG_AudioChannels = Convert.ToInt32(cbFFAudioChannels.Text)
             VideoEdit1.FFMPEG_AudioSampleRate = Convert.ToInt32(cbFFAudioSampleRate.Text)
             ' This is also kbit/s times 1000, so 128 becomes 128,000.
-            VideoEdit1.FFMPEG_AudioBitrate = CInt(Convert.ToInt32(cbFFAudioBitrate.Text) * 1000)
+            VideoEdit1.FFMPEG_AudioBitrate = Convert.ToInt32(cbFFAudioBitrate.Text) * 1000
 
             VideoEdit1.FFMPEG_Interlace = cbFFVideoInterlace.Checked
 

@@ -295,7 +295,7 @@ namespace VideoEdit_CS_Demo
             {
                 // Parsed as an int first, so a fractional quality such as "3.5" throws instead of
                 // being passed on as 3.5.
-                VideoEdit1.Audio_OggVorbis_Quality = (double)Convert.ToInt32(edOGGQuality.Text);
+                VideoEdit1.Audio_OggVorbis_Quality = Convert.ToInt32(edOGGQuality.Text);
 
                 VideoEdit1.Audio_OggVorbis_MinBitRate = Convert.ToInt32(cbOGGMinimum.Text);
                 VideoEdit1.Audio_OggVorbis_MaxBitRate = Convert.ToInt32(cbOGGMaximum.Text);
