@@ -20,16 +20,14 @@ namespace AxTordaRa {
             }
             // name is forwarded as given, including null or an empty string. The returned int is
             // whatever the component reports, including for a name it does not recognize.
-            int returnValue = this.ocx.Video_Transition_GetIDFromName(name);
-            return returnValue;
+            return this.ocx.Video_Transition_GetIDFromName(name);
         }
         
         public virtual int Video_Transition_Name_List_GetCount() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_Transition_Name_List_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.Video_Transition_Name_List_GetCount();
-            return returnValue;
+            return this.ocx.Video_Transition_Name_List_GetCount();
         }
         
         /// <summary>
@@ -41,24 +39,21 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_Transition_Name_List_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.Video_Transition_Name_List_GetItem(index);
-            return returnValue;
+            return this.ocx.Video_Transition_Name_List_GetItem(index);
         }
         
         public virtual int WMV_Custom_Audio_Codecs_GetCount() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_Custom_Audio_Codecs_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.WMV_Custom_Audio_Codecs_GetCount();
-            return returnValue;
+            return this.ocx.WMV_Custom_Audio_Codecs_GetCount();
         }
         
         public virtual string WMV_Custom_Audio_Codecs_GetItem(int index) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_Custom_Audio_Codecs_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.WMV_Custom_Audio_Codecs_GetItem(index);
-            return returnValue;
+            return this.ocx.WMV_Custom_Audio_Codecs_GetItem(index);
         }
         
         /// <summary>
@@ -69,8 +64,7 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_Custom_Audio_Formats_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.WMV_Custom_Audio_Formats_GetCount(codecName);
-            return returnValue;
+            return this.ocx.WMV_Custom_Audio_Formats_GetCount(codecName);
         }
         
         /// <summary>
@@ -81,8 +75,7 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_Custom_Audio_Formats_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.WMV_Custom_Audio_Formats_GetItem(codecName, index);
-            return returnValue;
+            return this.ocx.WMV_Custom_Audio_Formats_GetItem(codecName, index);
         }
         
         public virtual void WMV_Custom_Profile_Save_To_File(string filename) {
@@ -98,56 +91,49 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_Custom_Video_Codecs_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.WMV_Custom_Video_Codecs_GetCount();
-            return returnValue;
+            return this.ocx.WMV_Custom_Video_Codecs_GetCount();
         }
         
         public virtual string WMV_Custom_Video_Codecs_GetItem(int index) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_Custom_Video_Codecs_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.WMV_Custom_Video_Codecs_GetItem(index);
-            return returnValue;
+            return this.ocx.WMV_Custom_Video_Codecs_GetItem(index);
         }
         
         public virtual int WMV_Internal_Profiles_GetCount() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_Internal_Profiles_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.WMV_Internal_Profiles_GetCount();
-            return returnValue;
+            return this.ocx.WMV_Internal_Profiles_GetCount();
         }
         
         public virtual string WMV_Internal_Profiles_GetItem(int index) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_Internal_Profiles_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.WMV_Internal_Profiles_GetItem(index);
-            return returnValue;
+            return this.ocx.WMV_Internal_Profiles_GetItem(index);
         }
         
         public virtual int WMV_V8_Profiles_GetCount() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_V8_Profiles_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.WMV_V8_Profiles_GetCount();
-            return returnValue;
+            return this.ocx.WMV_V8_Profiles_GetCount();
         }
         
         public virtual string WMV_V8_Profiles_GetDescription(int index) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_V8_Profiles_GetDescription", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.WMV_V8_Profiles_GetDescription(index);
-            return returnValue;
+            return this.ocx.WMV_V8_Profiles_GetDescription(index);
         }
         
         public virtual string WMV_V8_Profiles_GetName(int index) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("WMV_V8_Profiles_GetName", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.WMV_V8_Profiles_GetName(index);
-            return returnValue;
+            return this.ocx.WMV_V8_Profiles_GetName(index);
         }
         
         public virtual void Video_Effects_Clear() {
@@ -392,8 +378,7 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_Filters_Add", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool returnValue = this.ocx.Video_Filters_Add(name);
-            return returnValue;
+            return this.ocx.Video_Filters_Add(name);
         }
         
         public virtual void Video_Filters_Clear() {
@@ -407,8 +392,7 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_Filters_Delete", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool returnValue = this.ocx.Video_Filters_Delete(name);
-            return returnValue;
+            return this.ocx.Video_Filters_Delete(name);
         }
         
         public virtual void Video_Renderer_Deinterlace_Modes_Fill() {
@@ -424,48 +408,42 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_Renderer_Deinterlace_Modes_GetCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.Video_Renderer_Deinterlace_Modes_GetCount();
-            return returnValue;
+            return this.ocx.Video_Renderer_Deinterlace_Modes_GetCount();
         }
         
         public virtual string Video_Renderer_Deinterlace_Modes_GetItem(int index) {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Video_Renderer_Deinterlace_Modes_GetItem", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.Video_Renderer_Deinterlace_Modes_GetItem(index);
-            return returnValue;
+            return this.ocx.Video_Renderer_Deinterlace_Modes_GetItem(index);
         }
         
         public virtual bool Filter_Exists_OGG_Muxer() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Filter_Exists_OGG_Muxer", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool returnValue = this.ocx.Filter_Exists_OGG_Muxer();
-            return returnValue;
+            return this.ocx.Filter_Exists_OGG_Muxer();
         }
         
         public virtual bool Filter_Exists_Vorbis_Encoder() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Filter_Exists_Vorbis_Encoder", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool returnValue = this.ocx.Filter_Exists_Vorbis_Encoder();
-            return returnValue;
+            return this.ocx.Filter_Exists_Vorbis_Encoder();
         }
         
         public virtual bool Filter_Supported_EVR() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Filter_Supported_EVR", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool returnValue = this.ocx.Filter_Supported_EVR();
-            return returnValue;
+            return this.ocx.Filter_Supported_EVR();
         }
         
         public virtual bool Filter_Supported_VMR9() {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Filter_Supported_VMR9", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool returnValue = this.ocx.Filter_Supported_VMR9();
-            return returnValue;
+            return this.ocx.Filter_Supported_VMR9();
         }
         
         /// <summary>
@@ -560,8 +538,7 @@ namespace AxTordaRa {
             }
             // The bool result and both ref values come from one component call. No caching happens
             // here, so each call queries the component again.
-            bool returnValue = this.ocx.IsFilePlayable(filename, ref errorCode, ref errorText);
-            return returnValue;
+            return this.ocx.IsFilePlayable(filename, ref errorCode, ref errorText);
         }
         
         public virtual void LoadTrustedFilters() {
@@ -610,8 +587,7 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Position_Get", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.Position_Get();
-            return returnValue;
+            return this.ocx.Position_Get();
         }
         
         /// <summary>
@@ -633,8 +609,7 @@ namespace AxTordaRa {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Progress", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.Progress();
-            return returnValue;
+            return this.ocx.Progress();
         }
     }
 }
