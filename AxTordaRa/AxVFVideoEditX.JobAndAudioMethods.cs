@@ -94,8 +94,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Codecs_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int num = this.ocx.Video_Codecs_GetCount();
-            return num;
+            return this.ocx.Video_Codecs_GetCount();
         }
 
         public virtual string Video_Codecs_GetItem(int index)
@@ -106,8 +105,7 @@ namespace AxTordaRa
             }
             // index is not compared with Video_Codecs_GetCount here. Out-of-range handling belongs
             // to the control.
-            string str = this.ocx.Video_Codecs_GetItem(index);
-            return str;
+            return this.ocx.Video_Codecs_GetItem(index);
         }
 
         public virtual bool Video_Codec_Has_Dialog(string name, TxVFPropertyPage pageType)
@@ -116,8 +114,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("Video_Codec_Has_Dialog", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool flag = this.ocx.Video_Codec_Has_Dialog(name, pageType);
-            return flag;
+            return this.ocx.Video_Codec_Has_Dialog(name, pageType);
         }
 
         public virtual void Video_Codec_Show_Dialog(string name, TxVFPropertyPage pageType)
@@ -306,8 +303,7 @@ namespace AxTordaRa
             }
             // filename is not checked for null or existence here. The bool is the control's own
             // result and is passed back untouched.
-            bool flag = this.ocx.Background_Image_Set_FromFile(filename);
-            return flag;
+            return this.ocx.Background_Image_Set_FromFile(filename);
         }
 
         public virtual void DirectShow_Filters_EventWatcher_Add(string name)
@@ -337,8 +333,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int num = this.ocx.DirectShow_Filters_GetCount();
-            return num;
+            return this.ocx.DirectShow_Filters_GetCount();
         }
 
         public virtual string DirectShow_Filters_GetItem(int index)
@@ -348,8 +343,7 @@ namespace AxTordaRa
                 throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // index is not compared with DirectShow_Filters_GetCount here.
-            string str = this.ocx.DirectShow_Filters_GetItem(index);
-            return str;
+            return this.ocx.DirectShow_Filters_GetItem(index);
         }
 
         public virtual void DirectShow_Filters_ProblemFilters_Fill()
@@ -369,8 +363,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_ProblemFilters_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int num = this.ocx.DirectShow_Filters_ProblemFilters_GetCount();
-            return num;
+            return this.ocx.DirectShow_Filters_ProblemFilters_GetCount();
         }
 
         public virtual string DirectShow_Filters_ProblemFilters_GetItem(int index)
@@ -380,8 +373,7 @@ namespace AxTordaRa
                 throw new AxHost.InvalidActiveXStateException("DirectShow_Filters_ProblemFilters_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // index is not compared with DirectShow_Filters_ProblemFilters_GetCount here.
-            string str = this.ocx.DirectShow_Filters_ProblemFilters_GetItem(index);
-            return str;
+            return this.ocx.DirectShow_Filters_ProblemFilters_GetItem(index);
         }
 
         public virtual bool DirectShow_Filter_Has_Dialog(string name, TxVFPropertyPage pageType)
@@ -390,8 +382,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Has_Dialog", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool flag = this.ocx.DirectShow_Filter_Has_Dialog(name, pageType);
-            return flag;
+            return this.ocx.DirectShow_Filter_Has_Dialog(name, pageType);
         }
 
         public virtual int DirectShow_Filter_Merit_Get(string name)
@@ -400,8 +391,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("DirectShow_Filter_Merit_Get", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int num = this.ocx.DirectShow_Filter_Merit_Get(name);
-            return num;
+            return this.ocx.DirectShow_Filter_Merit_Get(name);
         }
 
         public virtual bool DirectShow_Filter_Merit_Set(string name, int merit)
@@ -412,8 +402,7 @@ namespace AxTordaRa
             }
             // merit is not range-checked here. Success or failure is reported only through the
             // control's bool.
-            bool flag = this.ocx.DirectShow_Filter_Merit_Set(name, merit);
-            return flag;
+            return this.ocx.DirectShow_Filter_Merit_Set(name, merit);
         }
 
         public virtual void DirectShow_Filter_Show_Dialog(string name, TxVFPropertyPage pageType)
@@ -434,8 +423,7 @@ namespace AxTordaRa
             }
             // The int is returned exactly as the control reports it. No unit conversion happens
             // here.
-            int num = this.ocx.Duration();
-            return num;
+            return this.ocx.Duration();
         }
 
         public virtual bool Filter_Exists_FLV_Output()
@@ -446,8 +434,7 @@ namespace AxTordaRa
             }
             // The result comes from the control. This wrapper does not cache it, so each call asks
             // again.
-            bool flag = this.ocx.Filter_Exists_FLV_Output();
-            return flag;
+            return this.ocx.Filter_Exists_FLV_Output();
         }
 
         public virtual bool Filter_Exists_Matroska_Muxer()
@@ -457,8 +444,7 @@ namespace AxTordaRa
                 throw new AxHost.InvalidActiveXStateException("Filter_Exists_Matroska_Muxer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // Like Filter_Exists_FLV_Output, the answer is fetched fresh on every call.
-            bool flag = this.ocx.Filter_Exists_Matroska_Muxer();
-            return flag;
+            return this.ocx.Filter_Exists_Matroska_Muxer();
         }
 
         public virtual int Audio_Codecs_GetCount()
@@ -467,8 +453,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("Audio_Codecs_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int num = this.ocx.Audio_Codecs_GetCount();
-            return num;
+            return this.ocx.Audio_Codecs_GetCount();
         }
 
         public virtual string Audio_Codecs_GetItem(int index)
@@ -478,8 +463,7 @@ namespace AxTordaRa
                 throw new AxHost.InvalidActiveXStateException("Audio_Codecs_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // index is not compared with Audio_Codecs_GetCount here.
-            string str = this.ocx.Audio_Codecs_GetItem(index);
-            return str;
+            return this.ocx.Audio_Codecs_GetItem(index);
         }
 
         public virtual bool Audio_Codec_Has_Dialog(string name, TxVFPropertyPage pageType)
@@ -488,8 +472,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("Audio_Codec_Has_Dialog", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool flag = this.ocx.Audio_Codec_Has_Dialog(name, pageType);
-            return flag;
+            return this.ocx.Audio_Codec_Has_Dialog(name, pageType);
         }
 
         public virtual void Audio_Codec_Show_Dialog(string name, TxVFPropertyPage pageType)
@@ -579,8 +562,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("Audio_Effects_Count", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int num = this.ocx.Audio_Effects_Count(stream);
-            return num;
+            return this.ocx.Audio_Effects_Count(stream);
         }
 
         public virtual void Audio_Effects_DS_Chorus(int stream, int iD, double delay, double depth, double feedback, double frequency, int phase, bool waveform_Triangle, double wetDryMix)
@@ -698,8 +680,7 @@ namespace AxTordaRa
             }
             // The double comes straight from the control. No rounding or conversion happens in
             // this wrapper.
-            double num = this.ocx.Audio_Effects_DynamicAmplify_GetCurrentAmp(stream, iD);
-            return num;
+            return this.ocx.Audio_Effects_DynamicAmplify_GetCurrentAmp(stream, iD);
         }
 
         public virtual void Audio_Effects_EchoDelay(int stream, int iD, int delayAmp, int delay, bool highpass, bool killMain, int numDelays)
@@ -743,8 +724,7 @@ namespace AxTordaRa
             }
             // index selects a band of the equalizer identified by stream and iD. It is not
             // bounds-checked here.
-            int num = this.ocx.Audio_Effects_Equalizer_Band_Get(stream, iD, index);
-            return num;
+            return this.ocx.Audio_Effects_Equalizer_Band_Get(stream, iD, index);
         }
 
         public virtual void Audio_Effects_Equalizer_Band_Set(int stream, int iD, int index, int value)
@@ -764,8 +744,7 @@ namespace AxTordaRa
             {
                 throw new AxHost.InvalidActiveXStateException("Audio_Effects_Equalizer_Presets_GetCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int num = this.ocx.Audio_Effects_Equalizer_Presets_GetCount();
-            return num;
+            return this.ocx.Audio_Effects_Equalizer_Presets_GetCount();
         }
 
         public virtual string Audio_Effects_Equalizer_Presets_GetItem(int index)
@@ -775,8 +754,7 @@ namespace AxTordaRa
                 throw new AxHost.InvalidActiveXStateException("Audio_Effects_Equalizer_Presets_GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // index is not compared with Audio_Effects_Equalizer_Presets_GetCount here.
-            string str = this.ocx.Audio_Effects_Equalizer_Presets_GetItem(index);
-            return str;
+            return this.ocx.Audio_Effects_Equalizer_Presets_GetItem(index);
         }
 
         public virtual void Audio_Effects_Equalizer_Preset_Set(int stream, int iD, string name)

@@ -29,41 +29,34 @@ namespace AxTordaRa
 
         public virtual void OnError(string errorText)
         {
-            AxTordaRa.IVFVideoEditXEvents_OnErrorEvent e = new IVFVideoEditXEvents_OnErrorEvent(errorText);
             // The hosting control, not this multicaster, is passed as sender, so handlers see the
             // control they subscribed to.
-            parent.RaiseOnOnError(parent, e);
+            parent.RaiseOnOnError(parent, new IVFVideoEditXEvents_OnErrorEvent(errorText));
         }
         public virtual void OnMotion(int level, string matrix)
         {
-            AxTordaRa.IVFVideoEditXEvents_OnMotionEvent e = new IVFVideoEditXEvents_OnMotionEvent(level, matrix);
-            parent.RaiseOnOnMotion(parent, e);
+            parent.RaiseOnOnMotion(parent, new IVFVideoEditXEvents_OnMotionEvent(level, matrix));
         }
         public virtual void OnVideoFrameH(uint frame, int startTime, int stopTime)
         {
-            AxTordaRa.IVFVideoEditXEvents_OnVideoFrameHEvent e = new IVFVideoEditXEvents_OnVideoFrameHEvent(frame, startTime, stopTime);
-            parent.RaiseOnOnVideoFrameH(parent, e);
+            parent.RaiseOnOnVideoFrameH(parent, new IVFVideoEditXEvents_OnVideoFrameHEvent(frame, startTime, stopTime));
         }
         public virtual void OnVideoFrameI(int frame, int startTime, int stopTime)
         {
-            AxTordaRa.IVFVideoEditXEvents_OnVideoFrameIEvent e = new IVFVideoEditXEvents_OnVideoFrameIEvent(frame, startTime, stopTime);
-            parent.RaiseOnOnVideoFrameI(parent, e);
+            parent.RaiseOnOnVideoFrameI(parent, new IVFVideoEditXEvents_OnVideoFrameIEvent(frame, startTime, stopTime));
         }
         public virtual void OnProgress(int progress)
         {
-            AxTordaRa.IVFVideoEditXEvents_OnProgressEvent e = new IVFVideoEditXEvents_OnProgressEvent(progress);
-            parent.RaiseOnOnProgress(parent, e);
+            parent.RaiseOnOnProgress(parent, new IVFVideoEditXEvents_OnProgressEvent(progress));
         }
         public virtual void OnStart()
         {
             // Start and stop carry no data, so a bare EventArgs is raised.
-            System.EventArgs e = new System.EventArgs();
-            parent.RaiseOnOnStart(parent, e);
+            parent.RaiseOnOnStart(parent, new System.EventArgs());
         }
         public virtual void OnStop()
         {
-            System.EventArgs e = new System.EventArgs();
-            parent.RaiseOnOnStop(parent, e);
+            parent.RaiseOnOnStop(parent, new System.EventArgs());
         }
 
     }
