@@ -57,6 +57,22 @@ namespace AxTordaRa
             }
         }
 
+        /// <summary>
+        /// Where AxHost cannot answer a mnemonic (Mono throws NotImplementedException), the control
+        /// has no mnemonic of its own and the key is not taken.
+        /// </summary>
+        protected override bool ProcessMnemonic(char charCode)
+        {
+            try
+            {
+                return base.ProcessMnemonic(charCode);
+            }
+            catch (NotImplementedException)
+            {
+                return false;
+            }
+        }
+
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
         [DispId(700)]
         public virtual int Audio_Codec_BPS

@@ -11,6 +11,14 @@ namespace AxTordaRa.Tests
 {
     public class AxVFVideoEditXTests
     {
+        class MnemonicForm : Form
+        {
+            public bool TakesMnemonic(char key)
+            {
+                return ProcessMnemonic(key);
+            }
+        }
+
         static AxVFVideoEditX Shown(Form form)
         {
             AxVFVideoEditX control = new AxVFVideoEditX();
@@ -65,6 +73,18 @@ namespace AxTordaRa.Tests
                 string report = File.ReadAllText(output);
                 Assert.Contains("Video_Resize_Width = 640", report);
                 Assert.Contains("Input_Add_Video_File(clip.avi)", report);
+            }
+        }
+
+        [Fact]
+        public void ACharacterKeyOnTheFormIsNotTakenByTheControl()
+        {
+            using (MnemonicForm form = new MnemonicForm())
+            {
+                Shown(form);
+
+                Assert.False(form.TakesMnemonic('a'));
+                Assert.True(form.Visible);
             }
         }
 
